@@ -7,7 +7,6 @@ Namespace My
         Public Shared ReadOnly Property [Default] As MySettings = CType(Synchronized(New MySettings()), MySettings)
 
         <System.Configuration.ApplicationScopedSetting(),
-         System.Configuration.SpecialSetting(System.Configuration.SpecialSetting.ConnectionString),
          System.Configuration.DefaultSettingValue("Data Source=|DataDirectory|/CCSites.db")>
         Public ReadOnly Property CCSitesConnectionString As String
             Get
