@@ -79,6 +79,12 @@ Public Class ConfigSiteTests
         Type(form.ConfigurationDataGridView, 0, 0, "https://secure.example.org")
         form.OK_Button.PerformClick()
         Assert.That(RenviRio.Module1.ralriro_server_url, [Is].EqualTo("https://secure.example.org"))
+
+        ' A fresh database holds the configuration row with no server yet.
+        Execute("UPDATE [Configuration] SET [RALRIRO Server] = NULL")
+        form = OpenDialog()
+        form.OK_Button.PerformClick()
+        Assert.That(form.DialogResult, [Is].EqualTo(DialogResult.OK))
     End Sub
 
     <Test>
